@@ -1,0 +1,146 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+
+Public NotInheritable Class BatchRenameForm
+
+    ''' <summary>
+    ''' True while a run is in progress. Stop clears it, and the loop checks it before each file.
+    ''' </summary>
+    Private _running As Boolean
+
+    Sub New()
+        MyBase.New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+    End Sub
+
+    Private Sub BatchRenameForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+        FolderTextBox.AllowDrop = True
+    End Sub
+    Private Sub FolderTextBox_DragEnter(sender As Object, e As DragEventArgs) Handles FolderTextBox.DragEnter
+        ' For any other data the effect stays None, so the drop is refused.
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
+    End Sub
+
+    Private Sub FolderTextBox_DragDrop(sender As Object, e As DragEventArgs) Handles FolderTextBox.DragDrop
+        Dim FD() As String
+        FD = CType(e.Data.GetData(DataFormats.FileDrop), String())
+
+        ' When several items are dropped, only the last one stays in the box.
+        For Each DirNme As String In FD
+            FolderTextBox.Text = DirNme
+        Next
+    End Sub
+
+    Private Sub ReplaceRadio_CheckedChanged(sender As Object, e As EventArgs) Handles ReplaceRadio.CheckedChanged
+        If ReplaceRadio.Checked = True Then
+            ReplaceTextBox.ReadOnly = False
+        Else
+            ReplaceTextBox.ReadOnly = True
+            ReplaceTextBox.Clear()
+        End If
+    End Sub
+
+
+    Private Async Sub StartButton_Click(sender As Object, e As EventArgs) Handles StartButton.Click
+        If Me.FolderTextBox.Text = String.Empty Or Me.FindTextBox.Text = String.Empty Then
+            MessageBoxEx.Show(Me, "Please make sure the fields are filled up.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Return
+        ElseIf Not Directory.Exists(Me.FolderTextBox.Text) Then
+            MessageBoxEx.Show(Me, "The directory you chose doesn't exist.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Return
+        Else
+
+            Me._running = True
+            Me.StartButton.Enabled = False
+            Me.StopButton.Enabled = True
+
+            ' Only the folder's top level is listed, and only once, so renamed files are not
+            ' visited again.
+            Dim FileArray As String() = System.IO.Directory.GetFiles(FolderTextBox.Text)
+            Dim GFP As String
+            Dim GFN As String
+            Dim isRemove As Boolean
+            Dim isReplace As Boolean
+            Dim isPrefix As Boolean
+            Dim isSuffix As Boolean
+
+            ' The options are read once, so changing them during a run has no effect on it.
+            isRemove = Me.RemoveRadio.Checked
+            isReplace = Me.ReplaceRadio.Checked
+            isPrefix = Me.PrefixRadio.Checked
+            isSuffix = Me.SuffixRadio.Checked
+
+            For Each GFP In FileArray
+                ' A stop takes effect before the next file; the current file is still finished.
+                If Me._running = True Then
+                    Dim CS As String = Path.GetFileNameWithoutExtension(GFP)
+                    GFN = Path.GetFileName(GFP)
+
+                    Me.MessageLabel.Text = "Now Processing: " & GFN & "..."
+                    ' This yields to the UI thread, so the label repaints and a Stop click can be
+                    ' handled.
+                    Await System.Threading.Tasks.Task.Delay(100)
+
+                    Try
+                        If isPrefix Or isSuffix Then
+                            Dim StarFill As String = GFP
+                            ' The base name is replaced inside the full name: "a.txt" with "_x"
+                            ' becomes "a_x.txt".
+                            Dim NewFir As String = Path.Combine(Path.GetDirectoryName(StarFill), GFN.Replace(CS, CS & Me.FindTextBox.Text))
+
+                            If isPrefix Then
+                                NewFir = Path.Combine(Path.GetDirectoryName(StarFill), GFN.Replace(CS, Me.FindTextBox.Text & CS))
+                            End If
+                            Rename(StarFill, NewFir)
+                        ElseIf isRemove Then
+                            Dim RepFir As String
+                            Dim PosFir As String = GFP
+                            Dim WhatArray() As String
+                            ' The pieces apply in order, each to the result of the last: "h,a"
+                            ' turns "ham.txt" into "m.txt".
+                            WhatArray = Me.FindTextBox.Text.Split(","c)
+                            Dim arrayint As Integer
+                            RepFir = GFN
+                            For arrayint = 0 To WhatArray.Length - 1
+                                RepFir = RepFir.Replace(WhatArray(arrayint), String.Empty)
+                            Next arrayint
+                            Rename(PosFir, Path.Combine(Path.GetDirectoryName(PosFir), RepFir))
+                        ElseIf isReplace Then
+                            Dim RepFir As String
+                            Dim PosFir As String = GFP
+                            Dim WhatArray() As String
+                            WhatArray = Me.FindTextBox.Text.Split(","c)
+                            Dim arrayint As Integer
+                            RepFir = GFN
+                            For arrayint = 0 To WhatArray.Length - 1
+                                RepFir = RepFir.Replace(WhatArray(arrayint), Me.ReplaceTextBox.Text)
+                            Next arrayint
+                            Rename(PosFir, Path.Combine(Path.GetDirectoryName(PosFir), RepFir))
+                        End If
+                    Catch ex As Exception
+                        ' A failure skips only this file, and the run goes on.
+                        MessageBoxEx.Show(Me, "An error occured in the process of renaming the file " & GFN & ". This is what went wrong: " & Environment.NewLine & "ERROR: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        Continue For
+                    End Try
+                Else
+                    Exit For
+                End If
+            Next GFP
+
+            Me.MessageLabel.Text = "Done."
+            Me._running = False
+            Me.StartButton.Enabled = True
+            Me.StopButton.Enabled = False
+
+        End If
+    End Sub
+
+    Private Sub StopButton_Click(sender As Object, e As EventArgs) Handles StopButton.Click
+        Me._running = False
+        Me.StartButton.Enabled = True
+        Me.StopButton.Enabled = False
+    End Sub
+End Class
