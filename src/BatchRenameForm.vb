@@ -87,12 +87,12 @@ Public NotInheritable Class BatchRenameForm
                     Try
                         If isPrefix Or isSuffix Then
                             Dim StarFill As String = GFP
-                            ' The base name is replaced inside the full name: "a.txt" with "_x"
-                            ' becomes "a_x.txt".
-                            Dim NewFir As String = Path.Combine(Path.GetDirectoryName(StarFill), GFN.Replace(CS, CS & Me.FindTextBox.Text))
+                            ' The text goes next to the base name, never into the extension: "a.txt"
+                            ' with "_x" becomes "a_x.txt".
+                            Dim NewFir As String = Path.Combine(Path.GetDirectoryName(StarFill), CS & Me.FindTextBox.Text & Path.GetExtension(GFN))
 
                             If isPrefix Then
-                                NewFir = Path.Combine(Path.GetDirectoryName(StarFill), GFN.Replace(CS, Me.FindTextBox.Text & CS))
+                                NewFir = Path.Combine(Path.GetDirectoryName(StarFill), Me.FindTextBox.Text & GFN)
                             End If
                             Rename(StarFill, NewFir)
                         ElseIf isRemove Then

@@ -116,18 +116,18 @@ Public Class BatchRenameFormTests
 
     <Fact>
     Public Sub PrefixPutsTheTextBeforeEachBaseName()
-        MakeFiles("a.txt", "b.log")
+        MakeFiles("a.txt", "b.log", "t.txt")
         Run(_form.PrefixRadio, "x_")
         Assert.Equal("Done.", _form.MessageLabel.Text)
-        Assert.Equal({"x_a.txt", "x_b.log"}, FilesNow())
+        Assert.Equal({"x_a.txt", "x_b.log", "x_t.txt"}, FilesNow())
     End Sub
 
     <Fact>
     Public Sub SuffixPutsTheTextAfterEachBaseName()
-        MakeFiles("a.txt", "b.log")
+        MakeFiles("a.txt", "b.log", "t.txt")
         Run(_form.SuffixRadio, "_x")
         Assert.Equal("Done.", _form.MessageLabel.Text)
-        Assert.Equal({"a_x.txt", "b_x.log"}, FilesNow())
+        Assert.Equal({"a_x.txt", "b_x.log", "t_x.txt"}, FilesNow())
     End Sub
 
     <Fact>
