@@ -7,6 +7,10 @@ Public NotInheritable Class BatchRenameForm
     ''' True while a run is in progress. Stop clears it, and the loop checks it before each file.
     ''' </summary>
     Private _running As Boolean
+    ''' <summary>
+    ''' Counts the runs started, so a stopped run that resumes after a new Start can tell.
+    ''' </summary>
+    Private _runCount As Integer
 
     Sub New()
         MyBase.New()
@@ -54,6 +58,8 @@ Public NotInheritable Class BatchRenameForm
         Else
 
             Me._running = True
+            Me._runCount += 1
+            Dim ThisRun As Integer = Me._runCount
             Me.StartButton.Enabled = False
             Me.StopButton.Enabled = True
 
@@ -83,6 +89,8 @@ Public NotInheritable Class BatchRenameForm
                     ' This yields to the UI thread, so the label repaints and a Stop click can be
                     ' handled.
                     Await System.Threading.Tasks.Task.Delay(100)
+                    ' After Stop and a new Start, the new run takes this file and resets the label and buttons.
+                    If ThisRun <> Me._runCount Then Return
 
                     Try
                         If isPrefix Or isSuffix Then
