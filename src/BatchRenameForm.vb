@@ -29,12 +29,12 @@ Public NotInheritable Class BatchRenameForm
     End Sub
 
     Private Sub FolderTextBox_DragDrop(sender As Object, e As DragEventArgs) Handles FolderTextBox.DragDrop
-        Dim FD() As String
-        FD = CType(e.Data.GetData(DataFormats.FileDrop), String())
+        Dim DroppedPaths() As String
+        DroppedPaths = CType(e.Data.GetData(DataFormats.FileDrop), String())
 
         ' When several items are dropped, only the last one stays in the box.
-        For Each DirNme As String In FD
-            FolderTextBox.Text = DirNme
+        For Each DroppedPath As String In DroppedPaths
+            FolderTextBox.Text = DroppedPath
         Next
     End Sub
 
@@ -66,8 +66,8 @@ Public NotInheritable Class BatchRenameForm
             ' Only the folder's top level is listed, and only once, so renamed files are not
             ' visited again.
             Dim FileArray As String() = System.IO.Directory.GetFiles(FolderTextBox.Text)
-            Dim GFP As String
-            Dim GFN As String
+            Dim FilePath As String
+            Dim FileName As String
             Dim isRemove As Boolean
             Dim isReplace As Boolean
             Dim isPrefix As Boolean
@@ -79,13 +79,13 @@ Public NotInheritable Class BatchRenameForm
             isPrefix = Me.PrefixRadio.Checked
             isSuffix = Me.SuffixRadio.Checked
 
-            For Each GFP In FileArray
+            For Each FilePath In FileArray
                 ' A stop takes effect before the next file; the current file is still finished.
                 If Me._running = True Then
-                    Dim CS As String = Path.GetFileNameWithoutExtension(GFP)
-                    GFN = Path.GetFileName(GFP)
+                    Dim BaseName As String = Path.GetFileNameWithoutExtension(FilePath)
+                    FileName = Path.GetFileName(FilePath)
 
-                    Me.MessageLabel.Text = "Now Processing: " & GFN & "..."
+                    Me.MessageLabel.Text = "Now Processing: " & FileName & "..."
                     ' This yields to the UI thread, so the label repaints and a Stop click can be
                     ' handled.
                     Await System.Threading.Tasks.Task.Delay(100)
@@ -94,49 +94,49 @@ Public NotInheritable Class BatchRenameForm
 
                     Try
                         If isPrefix Or isSuffix Then
-                            Dim StarFill As String = GFP
+                            Dim StarFill As String = FilePath
                             ' The text goes next to the base name, never into the extension: "a.txt"
                             ' with "_x" becomes "a_x.txt".
-                            Dim NewFir As String = Path.Combine(Path.GetDirectoryName(StarFill), CS & Me.FindTextBox.Text & Path.GetExtension(GFN))
+                            Dim NewPath As String = Path.Combine(Path.GetDirectoryName(StarFill), BaseName & Me.FindTextBox.Text & Path.GetExtension(FileName))
 
                             If isPrefix Then
-                                NewFir = Path.Combine(Path.GetDirectoryName(StarFill), Me.FindTextBox.Text & GFN)
+                                NewPath = Path.Combine(Path.GetDirectoryName(StarFill), Me.FindTextBox.Text & FileName)
                             End If
-                            Rename(StarFill, NewFir)
+                            Rename(StarFill, NewPath)
                         ElseIf isRemove Then
-                            Dim RepFir As String
-                            Dim PosFir As String = GFP
-                            Dim WhatArray() As String
+                            Dim NewName As String
+                            Dim PosFir As String = FilePath
+                            Dim Pieces() As String
                             ' The pieces apply in order, each to the result of the last: "h,a"
                             ' turns "ham.txt" into "m.txt".
-                            WhatArray = Me.FindTextBox.Text.Split(","c)
-                            Dim arrayint As Integer
-                            RepFir = GFN
-                            For arrayint = 0 To WhatArray.Length - 1
-                                RepFir = RepFir.Replace(WhatArray(arrayint), String.Empty)
-                            Next arrayint
-                            Rename(PosFir, Path.Combine(Path.GetDirectoryName(PosFir), RepFir))
+                            Pieces = Me.FindTextBox.Text.Split(","c)
+                            Dim PieceIndex As Integer
+                            NewName = FileName
+                            For PieceIndex = 0 To Pieces.Length - 1
+                                NewName = NewName.Replace(Pieces(PieceIndex), String.Empty)
+                            Next PieceIndex
+                            Rename(PosFir, Path.Combine(Path.GetDirectoryName(PosFir), NewName))
                         ElseIf isReplace Then
-                            Dim RepFir As String
-                            Dim PosFir As String = GFP
-                            Dim WhatArray() As String
-                            WhatArray = Me.FindTextBox.Text.Split(","c)
-                            Dim arrayint As Integer
-                            RepFir = GFN
-                            For arrayint = 0 To WhatArray.Length - 1
-                                RepFir = RepFir.Replace(WhatArray(arrayint), Me.ReplaceTextBox.Text)
-                            Next arrayint
-                            Rename(PosFir, Path.Combine(Path.GetDirectoryName(PosFir), RepFir))
+                            Dim NewName As String
+                            Dim PosFir As String = FilePath
+                            Dim Pieces() As String
+                            Pieces = Me.FindTextBox.Text.Split(","c)
+                            Dim PieceIndex As Integer
+                            NewName = FileName
+                            For PieceIndex = 0 To Pieces.Length - 1
+                                NewName = NewName.Replace(Pieces(PieceIndex), Me.ReplaceTextBox.Text)
+                            Next PieceIndex
+                            Rename(PosFir, Path.Combine(Path.GetDirectoryName(PosFir), NewName))
                         End If
                     Catch ex As Exception
                         ' A failure skips only this file, and the run goes on.
-                        MessageBoxEx.Show(Me, "An error occured in the process of renaming the file " & GFN & ". This is what went wrong: " & Environment.NewLine & "ERROR: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        MessageBoxEx.Show(Me, "An error occured in the process of renaming the file " & FileName & ". This is what went wrong: " & Environment.NewLine & "ERROR: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                         Continue For
                     End Try
                 Else
                     Exit For
                 End If
-            Next GFP
+            Next FilePath
 
             Me.MessageLabel.Text = "Done."
             Me._running = False
