@@ -94,18 +94,16 @@ Public NotInheritable Class BatchRenameForm
 
                     Try
                         If isPrefix Or isSuffix Then
-                            Dim StarFill As String = FilePath
                             ' The text goes next to the base name, never into the extension: "a.txt"
                             ' with "_x" becomes "a_x.txt".
-                            Dim NewPath As String = Path.Combine(Path.GetDirectoryName(StarFill), BaseName & Me.FindTextBox.Text & Path.GetExtension(FileName))
+                            Dim NewPath As String = Path.Combine(Path.GetDirectoryName(FilePath), BaseName & Me.FindTextBox.Text & Path.GetExtension(FileName))
 
                             If isPrefix Then
-                                NewPath = Path.Combine(Path.GetDirectoryName(StarFill), Me.FindTextBox.Text & FileName)
+                                NewPath = Path.Combine(Path.GetDirectoryName(FilePath), Me.FindTextBox.Text & FileName)
                             End If
-                            Rename(StarFill, NewPath)
+                            Rename(FilePath, NewPath)
                         ElseIf isRemove Then
                             Dim NewName As String
-                            Dim PosFir As String = FilePath
                             Dim Pieces() As String
                             ' The pieces apply in order, each to the result of the last: "h,a"
                             ' turns "ham.txt" into "m.txt".
@@ -115,10 +113,9 @@ Public NotInheritable Class BatchRenameForm
                             For PieceIndex = 0 To Pieces.Length - 1
                                 NewName = NewName.Replace(Pieces(PieceIndex), String.Empty)
                             Next PieceIndex
-                            Rename(PosFir, Path.Combine(Path.GetDirectoryName(PosFir), NewName))
+                            Rename(FilePath, Path.Combine(Path.GetDirectoryName(FilePath), NewName))
                         ElseIf isReplace Then
                             Dim NewName As String
-                            Dim PosFir As String = FilePath
                             Dim Pieces() As String
                             Pieces = Me.FindTextBox.Text.Split(","c)
                             Dim PieceIndex As Integer
@@ -126,7 +123,7 @@ Public NotInheritable Class BatchRenameForm
                             For PieceIndex = 0 To Pieces.Length - 1
                                 NewName = NewName.Replace(Pieces(PieceIndex), Me.ReplaceTextBox.Text)
                             Next PieceIndex
-                            Rename(PosFir, Path.Combine(Path.GetDirectoryName(PosFir), NewName))
+                            Rename(FilePath, Path.Combine(Path.GetDirectoryName(FilePath), NewName))
                         End If
                     Catch ex As Exception
                         ' A failure skips only this file, and the run goes on.
