@@ -27,7 +27,7 @@ Partial Class BatchRenameForm
         Me.FolderTextBox = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.FindLabel = New DevComponents.DotNetBar.LabelX()
         Me.FindTextBox = New DevComponents.DotNetBar.Controls.TextBoxX()
-        Me.InformationLabel = New DevComponents.DotNetBar.LabelX()
+        Me.OptionsLabel = New DevComponents.DotNetBar.LabelX()
         Me.StartButton = New DevComponents.DotNetBar.ButtonX()
         Me.StatusBar = New DevComponents.DotNetBar.Metro.MetroStatusBar()
         Me.StatusLabel = New DevComponents.DotNetBar.LabelItem()
@@ -105,17 +105,17 @@ Partial Class BatchRenameForm
         Me.FindTextBox.TabStop = False
         Me.FindTextBox.WatermarkText = "Separate the things you want renmamed by commas. For example:    h,a,m"
         '
-        'InformationLabel
+        'OptionsLabel
         '
-        Me.InformationLabel.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
-        Me.InformationLabel.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.InformationLabel.Location = New System.Drawing.Point(0, 265)
-        Me.InformationLabel.Name = "InformationLabel"
-        Me.InformationLabel.Size = New System.Drawing.Size(94, 23)
-        Me.InformationLabel.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.InformationLabel.Symbol = ""
-        Me.InformationLabel.TabIndex = 5
-        Me.InformationLabel.Text = "Information:"
+        Me.OptionsLabel.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.OptionsLabel.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OptionsLabel.Location = New System.Drawing.Point(0, 265)
+        Me.OptionsLabel.Name = "OptionsLabel"
+        Me.OptionsLabel.Size = New System.Drawing.Size(94, 23)
+        Me.OptionsLabel.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.OptionsLabel.Symbol = ""
+        Me.OptionsLabel.TabIndex = 5
+        Me.OptionsLabel.Text = "Information:"
         '
         'StartButton
         '
@@ -315,7 +315,7 @@ Partial Class BatchRenameForm
         Me.Controls.Add(Me.StatusBar)
         Me.Controls.Add(Me.StartButton)
         Me.Controls.Add(Me.MessageLabel)
-        Me.Controls.Add(Me.InformationLabel)
+        Me.Controls.Add(Me.OptionsLabel)
         Me.Controls.Add(Me.FolderLabel)
         Me.Controls.Add(Me.FolderTextBox)
         Me.Controls.Add(Me.FindLabel)
@@ -338,7 +338,7 @@ Partial Class BatchRenameForm
     Friend WithEvents FolderLabel As DevComponents.DotNetBar.LabelX
     Friend WithEvents FindTextBox As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents FindLabel As DevComponents.DotNetBar.LabelX
-    Friend WithEvents InformationLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents OptionsLabel As DevComponents.DotNetBar.LabelX
     Friend WithEvents StartButton As DevComponents.DotNetBar.ButtonX
     Friend WithEvents StatusBar As DevComponents.DotNetBar.Metro.MetroStatusBar
     Friend WithEvents StatusLabel As DevComponents.DotNetBar.LabelItem
